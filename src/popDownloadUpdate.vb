@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Imports System.Timers
 Imports System.Diagnostics
 
-Public Class popDownloadUpdate
+Public Class frmDownloadUpdate
 
 
     Private Sub frmDownloadUpdate_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
