@@ -35,3 +35,58 @@ Module Host
         Return Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop")
     End Function
 End Module
+
+'Answers the modal dialogs a click opens, as a user does: one step a tick, from a timer started
+'before the click.
+Module Answers
+
+    Sub Answer(ByVal ParamArray steps() As Action)
+        Dim timer As New Timer With {.Interval = 300}
+        Dim nextStep As Integer = 0
+        AddHandler timer.Tick, Sub()
+                                   If nextStep = steps.Length - 1 Then timer.Stop()
+                                   nextStep += 1
+                                   steps(nextStep - 1)()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    'Types the file's path into Mono's file dialog and presses its Open button.
+    Sub ChooseFile(ByVal dialog As FileDialog, ByVal file As String)
+        CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = file
+        CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
+    End Sub
+
+    'Closes the message box that is up and returns its text.
+    Function CloseMessageBox() As String
+        For Each form As Form In Application.OpenForms
+            If form.GetType().Name = "MessageBoxForm" Then
+                Dim text As String = form.GetType().GetField("msgbox_text", Hidden).GetValue(form)
+                form.Close()
+                Return text
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    'A movie the player stand-in knows: a RIFF AVI header whose 'avih' chunk gives 25 frames a
+    'second and a 320x240 picture.
+    Function MakeAvi(ByVal folder As String, ByVal name As String, ByVal seconds As Integer) As String
+        Directory.CreateDirectory(folder)
+        Dim file As String = Path.Combine(folder, name)
+        Using writer As New BinaryWriter(IO.File.Create(file))
+            writer.Write("RIFF".ToCharArray()) : writer.Write(100) : writer.Write("AVI LIST".ToCharArray()) : writer.Write(76)
+            writer.Write("hdrlavih".ToCharArray()) : writer.Write(56)
+            For Each value As Integer In {40000, 0, 0, 0, seconds * 25, 0, 1, 0, 320, 240, 0, 0, 0, 0}
+                writer.Write(value)
+            Next
+        End Using
+        Return file
+    End Function
+
+    Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "subadd-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+End Module
