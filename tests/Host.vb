@@ -25,6 +25,13 @@ Module Host
         Return form
     End Function
 
+    'Disposes the forms a test opened, so that none is left for Mono's shutdown.
+    Sub Finish()
+        With Global.SubAdd_2007.My.MyProject.Forms
+            .frmMain = Nothing : .dlgEdit = Nothing : .dlgColor = Nothing : .dlgDVD = Nothing : .dlgSubHelp = Nothing : .dlgLoading = Nothing
+        End With
+    End Sub
+
     'Runs a Private handler of a form, as the control's event does.
     Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
         target.GetType().GetMethod(handler, Hidden).Invoke(target, New Object() {target, If(e, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
@@ -41,12 +48,13 @@ End Module
 Module Answers
 
     Sub Answer(ByVal ParamArray steps() As Action)
+        If steps.Length = 0 Then Return
+        ' A timer of its own for each step: Mono does not tick a timer again while its handler runs.
         Dim timer As New Timer With {.Interval = 300}
-        Dim nextStep As Integer = 0
         AddHandler timer.Tick, Sub()
-                                   If nextStep = steps.Length - 1 Then timer.Stop()
-                                   nextStep += 1
-                                   steps(nextStep - 1)()
+                                   timer.Stop()
+                                   Answer(steps.Skip(1).ToArray())
+                                   steps(0)()
                                End Sub
         timer.Start()
     End Sub

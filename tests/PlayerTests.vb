@@ -1,6 +1,7 @@
 Imports SubAdd_2007
 
 Public Class PlayerTests
+    Implements IDisposable
 
     Private ReadOnly form As frmMain = StartMainForm()
 
@@ -225,6 +226,10 @@ Public Class PlayerTests
         Assert.Equal(77, form.WMP1.settings.volume)
         form.VolChange("GoUp")
         Assert.Equal(15, form.WMP1.settings.volume)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
     End Sub
 
 End Class
