@@ -107,6 +107,8 @@ Public Class dlgMoviesNow
             RichTextBox1.Text &= datr
             Application.DoEvents()
         End While
+        ' Frees the connection: only two to one server may be open at once.
+        sr.Close()
 
         Application.DoEvents()
 

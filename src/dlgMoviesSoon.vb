@@ -99,6 +99,8 @@ Public Class dlgMoviesSoon
             RichTextBox1.Text = RichTextBox1.Text & tstring
             Application.DoEvents()
         Loop
+        ' Frees the connection: only two to one server may be open at once.
+        RetVal2.Close()
         Application.DoEvents()
         ' Matches the literal text font_red_title"> so each title starts right after it.
         TestExpression("font_red_title"">")

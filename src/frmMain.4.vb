@@ -296,7 +296,7 @@ Partial Public Class frmMain
     End Sub
 
     'Change the Title Box Enabled if needed
-    Private Sub cmbSite_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSite.TextChanged
+    Private Sub cmbSite_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSite.TextChanged, cmbSite.SelectedIndexChanged
 
         ' These five sites open a fixed page in SubSearch without the title, so the title box is
         ' disabled for them. The names must match the item text added in the hover handlers

@@ -33,7 +33,7 @@ Partial Public Class frmMain
         read.Close()
         write.Close()
 
-        Dim sr As New StreamReader(My.Computer.FileSystem.SpecialDirectories.Temp & "\SubAdd.txt")
+        Dim sr As New StreamReader(localFile)
         Dim Latest As String = sr.ReadLine()
 
         If Latest = "1.1.0" Then
@@ -56,7 +56,7 @@ Partial Public Class frmMain
 
         sr.Close()
 
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\SubAdd.txt")
+        My.Computer.FileSystem.DeleteFile(localFile)
     End Sub
 
     Private Sub cmdDonate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDonate.Click

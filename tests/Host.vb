@@ -29,6 +29,7 @@ Module Host
     Sub Finish()
         With Global.SubAdd_2007.My.MyProject.Forms
             .frmMain = Nothing : .dlgEdit = Nothing : .dlgColor = Nothing : .dlgDVD = Nothing : .dlgSubHelp = Nothing : .dlgLoading = Nothing
+            .frmDownloadUpdate = Nothing : .dlgMoviesNow = Nothing : .dlgMoviesOpening = Nothing : .dlgMoviesSoon = Nothing : .dlgMoviesBuzz = Nothing
         End With
     End Sub
 

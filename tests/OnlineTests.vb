@@ -1,0 +1,182 @@
+Imports SubAdd_2007
+
+'The stand-in web server (stubs/WebServer) on a free port of this machine, serving a folder the
+'tests fill; the program reaches it through http_proxy, as the start command sets it.
+Public Class WebSite
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = NewFolder()
+    Private ReadOnly server As Process
+
+    Public Sub New()
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        server = Process.Start("mono", String.Format("""{0}"" {1} ""{2}""", Path.Combine(Path.GetDirectoryName(GetType(WebSite).Assembly.Location), "WebServer.exe"), port, Folder))
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port & "/")
+        For tries As Integer = 1 To 50
+            Try
+                Using client As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
+    Public Sub Write(ByVal name As String, ByVal content As Byte())
+        Dim file As String = Path.Combine(Folder, name)
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.WriteAllBytes(file, content)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Kill()
+    End Sub
+End Class
+
+Public Class OnlineTests
+    Implements IClassFixture(Of WebSite), IDisposable
+
+    Private ReadOnly site As WebSite
+    Private ReadOnly form As frmMain = StartMainForm()
+    Private ReadOnly forms As Object = Global.SubAdd_2007.My.MyProject.Forms
+
+    Public Sub New(ByVal site As WebSite)
+        Me.site = site
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+
+    'Mono runs an address handed to Process.Start as a program path under the working directory
+    'before it fails; a script placed there tells that exactly that address was handed over.
+    Private Function HandsOver(ByVal address As String, ByVal action As Action) As Boolean
+        Dim folder As String = NewFolder()
+        Dim log As String = Path.Combine(folder, "handed")
+        Dim script As String = Path.Combine(folder, address.Replace("//", "/"))
+        Directory.CreateDirectory(Path.GetDirectoryName(script))
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch '" & log & "'" & vbLf)
+        Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        Dim previous As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            action()
+        Finally
+            Environment.CurrentDirectory = previous
+        End Try
+        For tries As Integer = 1 To 30
+            If IO.File.Exists(log) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    'J16
+    <Fact>
+    Public Sub SearchHandsTheSitesAddressForTheTitle()
+        form.TabControl1.SelectedTab = form.tpSearch
+        Raise(form, "rdAll_MouseHover", EventArgs.Empty)
+        Assert.Equal({"Subtitles.images.o2.cz", "Subscene", "DivX Subtitles", "RDW Subtitles", "Subbiee Search", "Any Subs"}, form.cmbSite.Items.Cast(Of String)())
+        Assert.Equal(New Point(form.rdAll.Left, form.rdAll.Bottom), form.cmbSite.Location)
+        Assert.True(form.cmbSite.Visible And form.rdAll.Checked)
+
+        form.cmbSite.SelectedIndex = 1
+        Dim message As String = Nothing
+        Answer(Sub() message = CloseMessageBox())
+        Raise(form, "cmdSearch_MouseUp")
+        Assert.Equal("You have to write the title first", message)
+
+        form.txtTitle1.Text = "Up"
+        Assert.True(HandsOver("http://subscene.com/subtitlesearch.aspx?title=Up", Sub() Raise(form, "cmdSearch_MouseUp")))
+    End Sub
+
+    'A language with one site keeps the list hidden and searches that site; the five sites that open
+    'a fixed page disable the title box.
+    <Fact>
+    Public Sub SiteListsAndTheTitleBox()
+        form.TabControl1.SelectedTab = form.tpSearch
+        Raise(form, "rdGerman_MouseHover", EventArgs.Empty)
+        Assert.False(form.cmbSite.Visible)
+        form.txtTitle1.Text = "Up"
+        Assert.True(HandsOver("http://www.subtitles.de/main.php?l=deutsch&such_str=Up", Sub() Raise(form, "cmdSearch_MouseUp")))
+
+        Dim disabled As New List(Of String)
+        For Each hover As String In {"rdAll", "rdSwedish", "rdTurkish", "rdGreek"}
+            Raise(form, hover & "_MouseHover", EventArgs.Empty)
+            For index As Integer = 0 To form.cmbSite.Items.Count - 1
+                form.cmbSite.SelectedIndex = index
+                If Not form.txtTitle1.Enabled Then disabled.Add(form.cmbSite.Text)
+            Next
+        Next
+        Assert.Equal({"Any Subs", "DivX Sweden", "Undertexter", "DivX Planet", "Videometre"}, disabled)
+    End Sub
+
+    'J17: each button downloads its page and lists the titles after each marker; one list at a time.
+    <Fact>
+    Public Sub MovieListsListTheTitlesOfTheirPages()
+        Dim lists As String()() = {New String() {"cmdNow", "dlgMoviesNow", "moviesNowPlaying.cfm"}, New String() {"cmdOpening", "dlgMoviesOpening", "moviesOpening.cfm"},
+                                   New String() {"cmdSoon", "dlgMoviesSoon", "moviesComingSoon.cfm"}, New String() {"cmdBuzz", "dlgMoviesBuzz", "moviesTheBuzz.cfm"}}
+        For Each list As String() In lists
+            site.Write(list(2), Text.Encoding.UTF8.GetBytes("<tr><td><a href=""/m1""><font class=""font_red_title"">" & list(1) & " One</font></a></td>" & vbLf &
+                                                            "<td><font class=""font_red_title"">Two &amp; Three</font></td></tr>" & vbLf))
+        Next
+        For Each list As String() In lists
+            Raise(form, list(0) & "_Click", EventArgs.Empty)
+            Dim shown As Form = CallByName(forms, list(1), CallType.Get)
+            Dim titles As ListBox = shown.GetType().GetProperty("ListBox1", Hidden).GetValue(shown, Nothing)
+            Assert.Equal({list(1) & " One", "Two &amp; Three"}, titles.Items.Cast(Of String)())
+            Assert.Equal("Double click for more details...", shown.GetType().GetProperty("lblWait", Hidden).GetValue(shown, Nothing).Text)
+            For Each other As String() In lists
+                If other IsNot list Then Raise(form, other(0) & "_Click", EventArgs.Empty)
+            Next
+            Assert.Equal(1, Application.OpenForms.Cast(Of Form)().Count(Function(open) open.Name.StartsWith("dlgMovies")))
+            titles.SelectedIndex = 0
+            Assert.True(HandsOver("http://www.google.com/search?q=" & list(1) & "%20One", Sub() Raise(shown, "ListBox1_DoubleClick", EventArgs.Empty)))
+            shown.Close()
+        Next
+    End Sub
+
+    'J18
+    <Fact>
+    Public Sub UpdateCheckSaysLatestOrDownloadsTheUpdate()
+        site.Write("updates/subadd.txt", Text.Encoding.ASCII.GetBytes("1.1.0" & vbLf))
+        Dim message As String = Nothing
+        Answer(Sub() message = CloseMessageBox())
+        Raise(form, "cmdUpdate_Click", EventArgs.Empty)
+        Assert.Equal("You are using the latest version", message)
+
+        Dim update(9999) As Byte
+        Call New Random(7).NextBytes(update)
+        site.Write("updates/SubAdd_Update.rar", update)
+        site.Write("updates/subadd.txt", Text.Encoding.ASCII.GetBytes("1.2.0" & vbLf & "http://subadd-updates.example/updates/SubAdd_Update.rar" & vbLf))
+        Raise(form, "cmdUpdate_Click", EventArgs.Empty)
+        Dim window As frmDownloadUpdate = forms.frmDownloadUpdate
+        Assert.True(window.Visible)
+        Assert.Equal("http://subadd-updates.example/updates/SubAdd_Update.rar", window.Button1.Tag)
+        Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height - window.Height, window.Top)
+
+        Try
+            window.webclientprogress()
+        Catch ex As ComponentModel.Win32Exception
+            ' Mono cannot open a document with Process.Start; the call stays.
+        End Try
+        Dim desktop As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Desktop", "SubAdd_Update.rar")
+        Assert.Equal(update, IO.File.ReadAllBytes(desktop))
+        Assert.StartsWith("downloaded 10 bytes", window.Label1.Text)
+    End Sub
+
+    'J19
+    <Fact>
+    Public Sub LinksAndDonateHandTheirAddressesOver()
+        Assert.True(HandsOver("mailto:support@maker.example", Sub() Raise(form, "LinkLabel1_LinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0)))))
+        Assert.True(HandsOver("http://subadd-updates.example/donate.html", Sub() Raise(form, "cmdDonate_Click", EventArgs.Empty)))
+        ' No script can stand at an address that ends in "/": Mono's failure is what shows.
+        Dim failure = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Raise(form, "LinkLabel2_LinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel2.Links(0))))
+        Assert.IsType(Of ComponentModel.Win32Exception)(failure.InnerException)
+    End Sub
+
+End Class
