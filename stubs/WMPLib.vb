@@ -70,7 +70,7 @@ Namespace WMPLib
 
         Friend Sub Open(ByVal path As String)
             media = New IWMPMedia(path)
-            Run(0, 0, "Stopped")
+            [stop]()
         End Sub
 
         Private Sub Run(ByVal newRate As Integer, ByVal position As Double, ByVal newStatus As String)

@@ -5,6 +5,13 @@ Public Class PlayerTests
 
     Private ReadOnly form As frmMain = StartMainForm()
 
+    'The seek bar, a Private control of frmMain.
+    Private ReadOnly Property SeekBar() As TrackBar
+        Get
+            Return GetType(frmMain).GetField("_trSeek", Hidden).GetValue(form)
+        End Get
+    End Property
+
     'Opens a movie through cmdOpen1's file dialog, as J2 does.
     Private Function OpenMovie(ByVal seconds As Integer) As String
         Dim file As String = MakeAvi(NewFolder(), "movie.avi", seconds)
@@ -86,7 +93,7 @@ Public Class PlayerTests
         Raise(form, "cmdStop_MouseUp")
         Assert.Equal("Stopped", form.WMP1.status)
         Assert.Equal(0.0, form.WMP1.Ctlcontrols.currentPosition)
-        Assert.Equal(0, GetType(frmMain).GetField("_trSeek", Hidden).GetValue(form).Value)
+        Assert.Equal(0, SeekBar.Value)
         Assert.False(form.Sub1.Visible)
         Assert.Equal(1, form.cmdPlay.Tag)
     End Sub
@@ -109,7 +116,7 @@ Public Class PlayerTests
     <Fact>
     Public Sub SeekBarFollowsThePlayerAndMovesIt()
         OpenMovie(90)
-        Dim trSeek As TrackBar = GetType(frmMain).GetField("_trSeek", Hidden).GetValue(form)
+        Dim trSeek As TrackBar = SeekBar
         Raise(form, "Timer1_Tick", EventArgs.Empty)
         Assert.Equal(90, trSeek.Maximum)
         Assert.Equal("Playing (Time: 00:00/01:30)", form.lblMovieStatus.Text)
@@ -213,7 +220,7 @@ Public Class PlayerTests
         form.btEnableOpen(0, 1, 0)
         form.btEnablePlayer(2, 2, 2, 2, 2, 2)
         form.btEnableOpen(2, 2, 2)
-        Assert.Equal({True, False, True, False, True, False}, {form.Controls.Find("trSeek", True)(0).Enabled, form.cmdPlay.Enabled, form.cmdStop.Enabled, form.cmdReverse.Enabled, form.cmdForward.Enabled, form.cmdMax.Enabled})
+        Assert.Equal({True, False, True, False, True, False}, {SeekBar.Enabled, form.cmdPlay.Enabled, form.cmdStop.Enabled, form.cmdReverse.Enabled, form.cmdForward.Enabled, form.cmdMax.Enabled})
         Assert.Equal({False, True, False}, {form.cmdOpen1.Enabled, form.cmdDisc.Enabled, form.cmdDelete1.Enabled})
     End Sub
 
