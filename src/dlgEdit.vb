@@ -5,7 +5,7 @@
 Public Class dlgEdit
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Bold, as frmMain gives the subtitle when it closes.
+        ' Bold, as frmMain gives the subtitle when it loads.
         frmMain.Sub1.Font = New Font(cmbFont.Text, Convert.ToSingle(udSize.Value), FontStyle.Bold)
         frmMain.Sub1.ForeColor = picColor.BackColor
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -565,24 +565,24 @@ nextline:
 
         iAdd = 0
 
-        ' Heights of exactly 479, 480, 599, 600, 1023 and 1024 match no branch, so iAdd stays 0
-        ' and the label does not move. Taller forms use a smaller share of the player height. For
-        ' example, a 700-tall form with a 600-tall player moves 600 / 25 = 24 pixels.
-        If Me.Height < 479 Then
+        ' The height bands meet at 480, 600 and 1024. Taller forms use a smaller share of the
+        ' player height. For example, a 700-tall form with a 600-tall player moves 600 / 25 = 24
+        ' pixels.
+        If Me.Height < 480 Then
 
             ' "/" gives a Double, and storing it in an Integer rounds to the nearest value. For
             ' example, 460 / 15 = 30.67 becomes 31.
             iAdd = (WMP1.Height) / 15
 
-        ElseIf Me.Height > 480 And Me.Height < 599 Then
+        ElseIf Me.Height < 600 Then
 
             iAdd = (WMP1.Height) / 20
 
-        ElseIf Me.Height > 600 And Me.Height < 1023 Then
+        ElseIf Me.Height < 1024 Then
 
             iAdd = (WMP1.Height) / 25
 
-        ElseIf Me.Height > 1024 Then
+        Else
 
             iAdd = (WMP1.Height) / 30
 
@@ -656,19 +656,19 @@ nextline:
         Dim ipos As Object = Sub1.Top + Sub1.Height
         Dim iAdd As Object
 
-        If Me.Height < 479 Then
+        If Me.Height < 480 Then
 
             iAdd = (WMP1.Height) / 15
 
-        ElseIf Me.Height > 480 And Me.Height < 599 Then
+        ElseIf Me.Height < 600 Then
 
             iAdd = (WMP1.Height) / 20
 
-        ElseIf Me.Height > 600 And Me.Height < 1023 Then
+        ElseIf Me.Height < 1024 Then
 
             iAdd = (WMP1.Height) / 25
 
-        ElseIf Me.Height > 1024 Then
+        Else
 
             iAdd = (WMP1.Height) / 30
 

@@ -377,7 +377,7 @@ Partial Public Class frmMain
         intTitle = txtTitle1.Text
 
         'When Title is empty..
-        If txtTitle1.Text = "" Then
+        If txtTitle1.Text = "" And txtTitle1.Enabled Then
             MsgBox("You have to write the title first")
 
             'When Title is not empty and Language is Dutch..

@@ -107,9 +107,6 @@ Partial Public Class frmMain
         dlgColor.txtGreen.Tag = 0
         dlgColor.txtBlue.Tag = 0
 
-        Sub1.Font = New Font(dlgEdit.cmbFont.Text, Convert.ToSingle(dlgEdit.udSize.Value), FontStyle.Bold)
-        Sub1.ForeColor = dlgEdit.picColor.BackColor
-
 
     End Sub
 
@@ -140,6 +137,8 @@ Partial Public Class frmMain
         dlgEdit.cmbFont.Text = My.Settings.Font
         dlgEdit.picColor.BackColor = My.Settings.Font_color
         dlgEdit.udSize.Value = My.Settings.Font_size
+        Sub1.Font = New Font(dlgEdit.cmbFont.Text, Convert.ToSingle(dlgEdit.udSize.Value), FontStyle.Bold)
+        Sub1.ForeColor = dlgEdit.picColor.BackColor
 
         cmdReset_MouseUp(sender, e)
 
@@ -206,9 +205,11 @@ Partial Public Class frmMain
                 Sub1.Text = dlgSubHelp.lstText.Text
                 If Sub1.Text.Contains("<i>") And Sub1.Text.Contains("</i>") Then
                     Sub1.Font = New Font(Sub1.Font.Name, Sub1.Font.Size, FontStyle.Bold Or FontStyle.Italic)
+                    Sub1.TextAlign = Drawing.ContentAlignment.MiddleCenter
                     Sub1.Text = Sub1.Text.Replace("<i>", "")
                     Sub1.Text = Sub1.Text.Replace("</i>", "")
                 ElseIf Sub1.Text.Contains("-") Then
+                    Sub1.Font = New Font(Sub1.Font.Name, Sub1.Font.Size, FontStyle.Bold)
                     Sub1.TextAlign = Drawing.ContentAlignment.MiddleLeft
                 Else
                     Sub1.Font = New Font(Sub1.Font.Name, Sub1.Font.Size, FontStyle.Bold)

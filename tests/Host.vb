@@ -39,6 +39,11 @@ Module Host
         Application.DoEvents()
     End Sub
 
+    'An installed font family other than the one the designer's Arial comes out as.
+    Function OtherFont() As String
+        Return FontFamily.Families.Last(Function(family) family.Name <> New Font("Arial", 12).Name).Name
+    End Function
+
     Function DesktopKey() As Microsoft.Win32.RegistryKey
         Return Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop")
     End Function

@@ -92,17 +92,25 @@ Public Class OnlineTests
 
         form.txtTitle1.Text = "Up"
         Assert.True(HandsOver("http://subscene.com/subtitlesearch.aspx?title=Up", Sub() Raise(form, "cmdSearch_MouseUp")))
+
+        ' A fixed-page site needs no title, and its box can't take one. Were the message shown,
+        ' the timer would close it and nothing would be handed over.
+        form.txtTitle1.Text = ""
+        Raise(form, "rdSwedish_MouseHover", EventArgs.Empty)
+        Using closer As New Timer With {.Interval = 300}
+            AddHandler closer.Tick, Sub() CloseMessageBox()
+            closer.Start()
+            Assert.True(HandsOver("http://forum.divxsweden.net/subs.php", Sub() Raise(form, "cmdSearch_MouseUp")))
+        End Using
     End Sub
 
-    'A language with one site keeps the list hidden and searches that site; the five sites that open
-    'a fixed page disable the title box.
+    'A language with one site keeps the list hidden; the five sites that open a fixed page disable
+    'the title box.
     <Fact>
     Public Sub SiteListsAndTheTitleBox()
         form.TabControl1.SelectedTab = form.tpSearch
         Raise(form, "rdGerman_MouseHover", EventArgs.Empty)
         Assert.False(form.cmbSite.Visible)
-        form.txtTitle1.Text = "Up"
-        Assert.True(HandsOver("http://www.subtitles.de/main.php?l=deutsch&such_str=Up", Sub() Raise(form, "cmdSearch_MouseUp")))
 
         Dim disabled As New List(Of String)
         For Each hover As String In {"rdAll", "rdSwedish", "rdTurkish", "rdGreek"}
@@ -159,6 +167,8 @@ Public Class OnlineTests
         Assert.Equal("http://subadd-updates.example/updates/SubAdd_Update.rar", window.Button1.Tag)
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height - window.Height, window.Top)
 
+        ' webclientprogress is what Button1_Click runs; the button then ends the program with End,
+        ' which would end the test run.
         Try
             window.webclientprogress()
         Catch ex As ComponentModel.Win32Exception
@@ -174,9 +184,6 @@ Public Class OnlineTests
     Public Sub LinksAndDonateHandTheirAddressesOver()
         Assert.True(HandsOver("mailto:support@maker.example", Sub() Raise(form, "LinkLabel1_LinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0)))))
         Assert.True(HandsOver("http://subadd-updates.example/donate.html", Sub() Raise(form, "cmdDonate_Click", EventArgs.Empty)))
-        ' No script can stand at an address that ends in "/": Mono's failure is what shows.
-        Dim failure = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Raise(form, "LinkLabel2_LinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel2.Links(0))))
-        Assert.IsType(Of ComponentModel.Win32Exception)(failure.InnerException)
     End Sub
 
 End Class

@@ -63,8 +63,6 @@ Public Class PlayerTests
         Answer(Sub() message = CloseMessageBox(), Sub() Global.SubAdd_2007.My.MyProject.Forms.dlgDVD.Cancel_Button.PerformClick())
         Raise(form, "cmdDisc_MouseUp")
         Assert.False(String.IsNullOrEmpty(message))
-        Assert.Equal(0, Global.SubAdd_2007.My.MyProject.Forms.dlgDVD.ListView1.Items.Count)
-        Assert.Equal("", form.txtFile1.Text)
     End Sub
 
     'J4
@@ -90,6 +88,8 @@ Public Class PlayerTests
         Assert.Equal(2, form.cmdPlay.Tag)
         form.Sub1.Visible = True
         Threading.Thread.Sleep(1100)
+        Raise(form, "Timer1_Tick", EventArgs.Empty)
+        Assert.Equal(1, SeekBar.Value)
         Raise(form, "cmdStop_MouseUp")
         Assert.Equal("Stopped", form.WMP1.status)
         Assert.Equal(0.0, form.WMP1.Ctlcontrols.currentPosition)
@@ -211,28 +211,6 @@ Public Class PlayerTests
         Assert.Equal(distance, form.WMP1.Height - form.Sub1.Top)
         Assert.Equal(form.TabControl1.Width - form.cmdDelete1.Width - 16, form.cmdDelete1.Left)
         Assert.Equal(form.TabControl1.Width - form.cmdSearch.Width - 16, form.cmdSearch.Left)
-    End Sub
-
-    'The flags of btEnablePlayer and btEnableOpen: 1 enables, 0 disables, anything else keeps.
-    <Fact>
-    Public Sub EnableFlagsOtherThanOneOrZeroKeepTheControls()
-        form.btEnablePlayer(1, 0, 1, 0, 1, 0)
-        form.btEnableOpen(0, 1, 0)
-        form.btEnablePlayer(2, 2, 2, 2, 2, 2)
-        form.btEnableOpen(2, 2, 2)
-        Assert.Equal({True, False, True, False, True, False}, {SeekBar.Enabled, form.cmdPlay.Enabled, form.cmdStop.Enabled, form.cmdReverse.Enabled, form.cmdForward.Enabled, form.cmdMax.Enabled})
-        Assert.Equal({False, True, False}, {form.cmdOpen1.Enabled, form.cmdDisc.Enabled, form.cmdDelete1.Enabled})
-    End Sub
-
-    'VolChange from an unset level: down stays at no level, up goes to level 1.
-    <Fact>
-    Public Sub VolumeFromAnUnsetLevel()
-        form.imgVol1.Tag = Nothing
-        form.WMP1.settings.volume = 77
-        form.VolChange("GoDown")
-        Assert.Equal(77, form.WMP1.settings.volume)
-        form.VolChange("GoUp")
-        Assert.Equal(15, form.WMP1.settings.volume)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

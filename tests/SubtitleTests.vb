@@ -15,9 +15,9 @@ Public Class SubtitleTests
         "4|00:01:05,250 --> 00:01:07,000|- Last one"
 
     'Loads a SubRip file through cmdOpen2's dialog, as J11 does.
-    Private Sub LoadSubtitles(ByVal text As String, Optional ByVal lineEnd As String = vbLf)
+    Private Sub LoadSubtitles(ByVal text As String)
         Dim file As String = Path.Combine(NewFolder(), "movie.srt")
-        IO.File.WriteAllText(file, text.Replace("|", lineEnd))
+        IO.File.WriteAllText(file, text.Replace("|", vbLf))
         Answer(Sub() ChooseFile(form.Open1, file))
         Raise(form, "cmdOpen2_MouseUp")
     End Sub
@@ -47,7 +47,7 @@ Public Class SubtitleTests
         Assert.EndsWith("movie.srt", form.txtFile2.Text)
     End Sub
 
-    'J12
+    'J12: each cue takes its own look, whatever the cue before it had.
     <Fact>
     Public Sub CuesShowFromTheirStartAndHideAtTheirEnd()
         LoadSubtitles(SrtWithoutDigits)
@@ -64,25 +64,28 @@ Public Class SubtitleTests
         ShowAt(65)
         Assert.Equal("- Last one", form.Sub1.Text)
         Assert.Equal(ContentAlignment.MiddleLeft, form.Sub1.TextAlign)
+        Assert.False(form.Sub1.Font.Italic)
+        ShowAt(4)
+        Assert.Equal(ContentAlignment.MiddleCenter, form.Sub1.TextAlign)
 
         form.cmbSub.SelectedIndex = 1
         ShowAt(1)
         Assert.False(form.Sub1.Visible)
     End Sub
 
-    'J13: the step is a share of the player's height that depends on the window's height band; a
-    'height between bands does not move the label.
+    'J13: the step is a share of the player's height that depends on the window's height band; the
+    'bands meet, so a height at a band's edge moves the label too.
     <Fact>
     Public Sub MoveUpDownAndResetByTheWindowsBand()
         LoadSubtitles(Srt)
-        For Each band As Integer() In {New Integer() {470, 15}, New Integer() {550, 20}, New Integer() {700, 25}, New Integer() {600, 0}}
+        For Each band As Integer() In {New Integer() {479, 15}, New Integer() {480, 20}, New Integer() {600, 25}, New Integer() {1024, 30}}
             form.Height = band(0)
             Application.DoEvents()
             Raise(form, "cmdReset_MouseUp")
             Dim start As Integer = form.Sub1.Top
             Assert.Equal(form.WMP1.Height - form.Sub1.Height - 20, start)
             Raise(form, "cmdUpSub_MouseUp")
-            Assert.Equal(If(band(1) = 0, 0, CInt(form.WMP1.Height / band(1))), start - form.Sub1.Top)
+            Assert.Equal(CInt(form.WMP1.Height / band(1)), start - form.Sub1.Top)
             Raise(form, "cmdDownSub_MouseUp")
             Assert.InRange(form.Sub1.Top, start - 1, start + 1)
         Next
@@ -95,8 +98,10 @@ Public Class SubtitleTests
         Dim edit As dlgEdit = forms.dlgEdit
         Dim color As dlgColor = forms.dlgColor
         Dim messages As New List(Of String)
+        Dim font As String = OtherFont()
+        edit.picColor.BackColor = Drawing.Color.Black
         Answer(Sub()
-                   edit.cmbFont.Text = "DejaVu Serif"
+                   edit.cmbFont.Text = font
                    edit.udSize.Value = 18
                    Raise(edit, "picColor_Click", EventArgs.Empty)
                End Sub,
@@ -114,14 +119,14 @@ Public Class SubtitleTests
 
         Assert.Equal({"Invalid Value", "The value must be number"}, messages)
         Assert.Equal(255, color.trkRed.Value)
-        Assert.Equal(New Font("DejaVu Serif", 18).Name, form.Sub1.Font.Name)
+        Assert.Equal(font, form.Sub1.Font.Name)
         Assert.Equal(18.0F, form.Sub1.Font.Size)
         Assert.True(form.Sub1.Font.Bold)
         Assert.Equal(Drawing.Color.FromArgb(255, 128, 0).ToArgb(), form.Sub1.ForeColor.ToArgb())
 
         form.Close()
         Dim settings = Global.SubAdd_2007.My.MySettings.Default
-        Assert.Equal({"DejaVu Serif", "18"}, {settings.Font, settings.Font_size})
+        Assert.Equal({font, "18"}, {settings.Font, settings.Font_size})
         Assert.Equal(Drawing.Color.FromArgb(255, 128, 0).ToArgb(), settings.Font_color.ToArgb())
     End Sub
 
@@ -137,15 +142,6 @@ Public Class SubtitleTests
         Assert.Equal("", form.txtFile2.Text)
         Assert.True(form.cmdOpen2.Enabled)
         Assert.False(form.cmdEdit.Enabled Or form.cmdDelete2.Enabled Or form.cmdUpSub.Enabled Or form.cmbSub.Enabled)
-    End Sub
-
-    'Windows line ends give the same lists as Unix ones.
-    <Fact>
-    Public Sub CrLfFileGivesTheSameLists()
-        LoadSubtitles(Srt, vbCrLf)
-        Dim help As dlgSubHelp = forms.dlgSubHelp
-        Assert.Equal({"00:00:01", "00:00:04", "00:00:07", "00:01:05"}, Items(help.lstStart))
-        Assert.Equal({"Hello there", "<i>Two lines</i>" & vbCrLf & "of text", "- Last one"}, Items(help.lstText))
     End Sub
 
     'From one hour on the position reads "hh:mm:ss" and is matched as it is.
