@@ -21,15 +21,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property imgBackMain() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("imgBackMain", resourceCulture), System.Drawing.Bitmap)
