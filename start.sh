@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the program with its stand-ins (stubs/): the media player and track-bar controls are
-# built in, and the web-server stand-in serves the folder $SUBADD_WEB (default ~/subadd-web) on
+# built in, and the web-server stand-in serves the folder $SUBADD_WEB (default stubs/web) on
 # port $SUBADD_WEB_PORT (default 8089), reached through http_proxy. Under xvfb-run where there
 # is no display.
 set -euo pipefail
@@ -9,9 +9,8 @@ dotnet build src/SubAdd2007.vbproj -nologo -v q
 dotnet build stubs/WebServer/WebServer.vbproj -nologo -v q
 # What every Windows profile has and Mono lacks: the Control Panel\Desktop key and a Desktop folder.
 mkdir -p ~/.mono/registry/CurrentUser/"control panel"/desktop ~/Desktop
-web=${SUBADD_WEB:-$HOME/subadd-web}
+web=${SUBADD_WEB:-$PWD/stubs/web}
 port=${SUBADD_WEB_PORT:-8089}
-mkdir -p "$web"
 mono stubs/WebServer/bin/Debug/net48/WebServer.exe "$port" "$web" &
 server=$!
 trap 'kill $server 2>/dev/null || true' EXIT

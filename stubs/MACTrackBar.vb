@@ -1,5 +1,6 @@
 ' Stand-in for EConTech's MACTrackBar, a third-party control that no registry serves: a plain
-' TrackBar that accepts a transparent background and keeps the look settings the designer gives.
+' TrackBar that accepts a transparent background, keeps the designer's size and keeps the look
+' settings the designer gives.
 Namespace EConTech.Windows.MACUI
 
     Public Class MACTrackBar
@@ -7,6 +8,8 @@ Namespace EConTech.Windows.MACUI
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            ' Mono sizes an AutoSize track bar to 45 px, which would cover the buttons below it.
+            AutoSize = False
         End Sub
 
         Public Property BorderColor() As Color
