@@ -41,7 +41,8 @@ Module Host
 
     'An installed font family other than the one the designer's Arial comes out as.
     Function OtherFont() As String
-        Return FontFamily.Families.Last(Function(family) family.Name <> New Font("Arial", 12).Name).Name
+        Dim designers As String = New Font("Arial", 12).Name
+        Return FontFamily.Families.Last(Function(family) family.Name <> designers).Name
     End Function
 
     Function DesktopKey() As Microsoft.Win32.RegistryKey
