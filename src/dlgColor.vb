@@ -36,9 +36,9 @@ Public Class dlgColor
     End Sub
 
     Private Sub clrupdate()
-        ' The colour is read from the text boxes, not the sliders. Each box must hold a whole
-        ' number from 0 to 255 or this call fails.
-        picColor.BackColor = Color.FromArgb(255, txtRed.Text, txtGreen.Text, txtBlue.Text)
+        ' The colour is read from the sliders: a box moves its slider only with a number from 0 to
+        ' 255, so an empty or wrong box keeps its last good value.
+        picColor.BackColor = Color.FromArgb(255, trkRed.Value, trkGreen.Value, trkBlue.Value)
     End Sub
 
     Private Sub dlgColor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

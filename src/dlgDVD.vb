@@ -29,8 +29,8 @@ Public Class dlgDVD
 
         ListView1.Items.Clear()
         ' Indexes run from 0 to count - 1, so the last pass fills the bar; 3 drives give a maximum
-        ' of 2.
-        dlgLoading.ProgressBar1.Maximum = frmMain.WMP1.cdromCollection.count - 1
+        ' of 2, and no drive 0.
+        dlgLoading.ProgressBar1.Maximum = Math.Max(0, frmMain.WMP1.cdromCollection.count - 1)
         For i = 0 To frmMain.WMP1.cdromCollection.count - 1
             ' Drives whose playlist is named "No Disc in Drive" are left out of the list.
             If frmMain.WMP1.cdromCollection.Item(i).Playlist.name = "No Disc in Drive" Then
@@ -44,6 +44,7 @@ Public Class dlgDVD
         dlgLoading.Close()
         Exit Sub
 er:
+        dlgLoading.Close()
         MsgBox(Err.Description, MsgBoxStyle.Information, Nothing)
     End Sub
 

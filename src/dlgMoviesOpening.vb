@@ -87,7 +87,7 @@ Public Class dlgMoviesOpening
     End Sub
 
     Private Sub NewMovies(ByVal iurl As Object)
-        On Error Resume Next
+        On Error GoTo er
 
         lblWait.Text = ".:: Please Wait ::."
         Application.DoEvents()
@@ -115,6 +115,9 @@ Public Class dlgMoviesOpening
         ' The pattern has no special regex characters, so it matches the literal marker text.
         TestExpression("font_red_title"">")
         lblWait.Text = "Double click for more details..."
+        Exit Sub
+er:
+        lblWait.Text = Err.Description
 
     End Sub
 

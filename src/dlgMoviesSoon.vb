@@ -81,9 +81,8 @@ Public Class dlgMoviesSoon
     End Sub
 
     Private Sub NewMovies(ByVal iurl As Object)
-        ' Any failure moves on to the next statement, so the label still changes after a failed
-        ' download.
-        On Error Resume Next
+        ' Any failure ends the download and shows its error in the label.
+        On Error GoTo er
         lblWait.Text = ".:: Please Wait ::."
         Application.DoEvents()
         Dim url As String = iurl
@@ -105,6 +104,9 @@ Public Class dlgMoviesSoon
         ' Matches the literal text font_red_title"> so each title starts right after it.
         TestExpression("font_red_title"">")
         lblWait.Text = "Double click for more details..."
+        Exit Sub
+er:
+        lblWait.Text = Err.Description
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

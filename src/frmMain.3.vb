@@ -363,7 +363,8 @@ Partial Public Class frmMain
 
         cmdOpen2.Image = My.Resources.imgOpenSel
         ' This covers the whole handler. Any failing statement, such as indexing a timing line
-        ' shorter than 25 characters, is skipped and loading carries on.
+        ' shorter than 25 characters, is skipped and loading carries on; a file that can't be
+        ' opened ends the load with its error.
         On Error Resume Next
 
         Open1.Filter = "SubRip (*.srt)|*.srt"
@@ -391,6 +392,7 @@ Partial Public Class frmMain
 
 
             oFile = New System.IO.StreamReader(Open1.FileName, System.Text.Encoding.Default)
+            If oFile Is Nothing Then dlgLoading.Close() : MsgBox(Err.Description, MsgBoxStyle.Information, Nothing) : Exit Sub
             lLine = 0
             ' Read takes the first character of each line and ReadLine takes the rest, so each
             ' pass of this loop counts one line. The file is reopened below so parsing starts at
@@ -429,6 +431,8 @@ Partial Public Class frmMain
                     ' "00:01:02" and characters 17-24 give "00:01:04". Milliseconds are dropped.
                     sLine2 = sLine1(0) & sLine1(1) & sLine1(2) & sLine1(3) & sLine1(4) & sLine1(5) & sLine1(6) & sLine1(7)
                     dlgSubHelp.lstStart.Items.Add(sLine2)
+                    ' Emptied first, so an end time that can't be cut is added empty, not as the start.
+                    sLine2 = ""
                     sLine2 = sLine1(17) & sLine1(18) & sLine1(19) & sLine1(20) & sLine1(21) & sLine1(22) & sLine1(23) & sLine1(24)
                     dlgSubHelp.lstEnd.Items.Add(sLine2)
 
@@ -446,12 +450,12 @@ Partial Public Class frmMain
 
                         ' At end of file sLine2 is Nothing, which counts as "", so a last cue with
                         ' no blank line after it is still added. If the line read ahead is
-                        ' numeric, the cue text is not added.
+                        ' numeric, the cue's first line is added alone.
                         If Not IsNumeric(sLine2) And Not sLine2 = "" Then
 
                             dlgSubHelp.lstText.Items.Add(sLine1 & vbCrLf & sLine2)
 
-                        ElseIf sLine2 = "" Then
+                        Else
 
                             dlgSubHelp.lstText.Items.Add(sLine1)
 

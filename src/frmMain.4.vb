@@ -374,7 +374,8 @@ Partial Public Class frmMain
         Dim intTitle As String
         ' The site is picked by the combo text, so each branch string must equal an item added in
         ' a hover handler. Text that matches no branch opens nothing.
-        intTitle = txtTitle1.Text
+        ' Escaped, so spaces and "&" or "#" in a title stay inside the address.
+        intTitle = Uri.EscapeDataString(txtTitle1.Text)
 
         'When Title is empty..
         If txtTitle1.Text = "" And txtTitle1.Enabled Then

@@ -10,7 +10,13 @@ Partial Public Class frmMain
         Dim localFile As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\subadd.txt"
 
         Dim webClient As New Net.WebClient
-        Dim read As IO.Stream = webClient.OpenRead(serverFile)
+        Dim read As IO.Stream = Nothing
+        Try
+            read = webClient.OpenRead(serverFile)
+        Catch ex As Net.WebException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         Dim write As New IO.FileStream(localFile, IO.FileMode.Create)
         Dim ContentLength As Integer
         Dim header As Net.WebHeaderCollection = webClient.ResponseHeaders()
@@ -20,7 +26,7 @@ Partial Public Class frmMain
                 Exit For
             End If
         Next
-        Dim byt As Byte
+        Dim byt As Integer
         Try
             byt = read.ReadByte
             While Not byt = -1

@@ -28,7 +28,7 @@ Public Class frmDownloadUpdate
         Dim Stream_Content As Stream = webclient1.OpenRead(URL)
         Dim localStream As New FileStream(TempFile, FileMode.Create)
         Dim headList As WebHeaderCollection = webclient1.ResponseHeaders
-        Dim byteread As Byte
+        Dim byteread As Integer
         Dim fileLength As Integer
         For i As Integer = 0 To headList.Count - 1
             If headList.GetKey(i) = "Content-Length" Then
@@ -37,7 +37,8 @@ Public Class frmDownloadUpdate
             End If
         Next
         ProgressBar1.Value = 0
-        ProgressBar1.Maximum = fileLength
+        ' With no Content-Length header fileLength stays 0, and the bar then has no end to pass.
+        ProgressBar1.Maximum = If(fileLength = 0, Integer.MaxValue, fileLength)
         Try
             byteread = Stream_Content.ReadByte
             Do Until byteread = -1
@@ -55,7 +56,7 @@ Public Class frmDownloadUpdate
         localStream.Close()
         ProgressBar1.Value = 0
         Label1.Text = "downloaded " & Math.Ceiling(fileLength * 0.0009765625) & " bytes in " & Int(DateTime.Now.Subtract(Started_at).TotalSeconds) & " seconds"
-        If My.Computer.FileSystem.GetFileInfo(TempFile).Length = fileLength Then
+        If fileLength = 0 Or My.Computer.FileSystem.GetFileInfo(TempFile).Length = fileLength Then
             Process.Start(TempFile)
         Else
             MsgBox("An error occured", MsgBoxStyle.Critical)

@@ -8,11 +8,15 @@ Public Class WebSite
     Public ReadOnly Folder As String = NewFolder()
     Private ReadOnly server As Process
 
-    Public Sub New()
+    Public Shared Function FreePort() As Integer
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
+    End Function
+
+    Public Sub New()
+        Dim port As Integer = FreePort()
         server = Process.Start("mono", String.Format("""{0}"" {1} ""{2}""", Path.Combine(Path.GetDirectoryName(GetType(WebSite).Assembly.Location), "WebServer.exe"), port, Folder))
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port & "/")
         For tries As Integer = 1 To 50
@@ -128,6 +132,15 @@ Public Class OnlineTests
     Public Sub MovieListsListTheTitlesOfTheirPages()
         Dim lists As String()() = {New String() {"cmdNow", "dlgMoviesNow", "moviesNowPlaying.cfm"}, New String() {"cmdOpening", "dlgMoviesOpening", "moviesOpening.cfm"},
                                    New String() {"cmdSoon", "dlgMoviesSoon", "moviesComingSoon.cfm"}, New String() {"cmdBuzz", "dlgMoviesBuzz", "moviesTheBuzz.cfm"}}
+        ' Before the pages are there: the failed download shows its error where the wait text was.
+        Using watchdog As New Threading.Timer(Sub() Environment.FailFast("A movie list hangs on a page it can't download"), Nothing, 30000, Threading.Timeout.Infinite)
+            For Each list As String() In lists
+                Raise(form, list(0) & "_Click", EventArgs.Empty)
+                Dim failed As Form = CallByName(forms, list(1), CallType.Get)
+                Assert.Contains("404", failed.GetType().GetProperty("lblWait", Hidden).GetValue(failed, Nothing).Text)
+                failed.Close()
+            Next
+        End Using
         For Each list As String() In lists
             site.Write(list(2), Text.Encoding.UTF8.GetBytes("<tr><td><a href=""/m1""><font class=""font_red_title"">" & list(1) & " One</font></a></td>" & vbLf &
                                                             "<td><font class=""font_red_title"">Two &amp; Three</font></td></tr>" & vbLf))
@@ -151,8 +164,14 @@ Public Class OnlineTests
     'J18
     <Fact>
     Public Sub UpdateCheckSaysLatestOrDownloadsTheUpdate()
-        site.Write("updates/subadd.txt", Text.Encoding.ASCII.GetBytes("1.1.0" & vbLf))
+        ' An update server that can't be reached is reported.
+        IO.File.Delete(Path.Combine(site.Folder, "updates", "subadd.txt"))
         Dim message As String = Nothing
+        Answer(Sub() message = CloseMessageBox())
+        Raise(form, "cmdUpdate_Click", EventArgs.Empty)
+        Assert.Contains("404", message)
+
+        site.Write("updates/subadd.txt", Text.Encoding.ASCII.GetBytes("1.1.0" & vbLf))
         Answer(Sub() message = CloseMessageBox())
         Raise(form, "cmdUpdate_Click", EventArgs.Empty)
         Assert.Equal("You are using the latest version", message)
@@ -177,6 +196,35 @@ Public Class OnlineTests
         Dim desktop As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Desktop", "SubAdd_Update.rar")
         Assert.Equal(update, IO.File.ReadAllBytes(desktop))
         Assert.StartsWith("downloaded 10 bytes", window.Label1.Text)
+
+        ' A server that sends the update with no Content-Length, reached straight, not through the
+        ' stand-in.
+        Dim server As New Net.HttpListener
+        Dim port As Integer = WebSite.FreePort()
+        server.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        server.Start()
+        server.BeginGetContext(Sub(result)
+                                   Dim response As Net.HttpListenerResponse = server.EndGetContext(result).Response
+                                   response.SendChunked = True
+                                   response.OutputStream.Write(update, 0, update.Length)
+                                   response.Close()
+                               End Sub, Nothing)
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy()
+        IO.File.Delete(desktop)
+        window = forms.frmDownloadUpdate
+        window.Button1.Tag = "http://127.0.0.1:" & port & "/SubAdd_Update.rar"
+        message = Nothing
+        Answer(Sub() message = CloseMessageBox())
+        Try
+            window.webclientprogress()
+        Catch ex As ComponentModel.Win32Exception
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            server.Close()
+        End Try
+        Assert.Null(message)
+        Assert.Equal(update, IO.File.ReadAllBytes(desktop))
     End Sub
 
     'J19

@@ -56,13 +56,22 @@ Public Class PlayerTests
         Assert.True(form.cmdDelete1.Enabled)
     End Sub
 
+    'No drive lists nothing, with no error, and the loading window closes.
     <Fact>
-    Public Sub OpenDiscWithNoDriveGivesTheDialogsMessage()
+    Public Sub OpenDiscWithNoDriveListsNothing()
         Environment.SetEnvironmentVariable("WMP_CDROM_DRIVES", Nothing)
         Dim message As String = Nothing
-        Answer(Sub() message = CloseMessageBox(), Sub() Global.SubAdd_2007.My.MyProject.Forms.dlgDVD.Cancel_Button.PerformClick())
+        Dim listed As Integer = -1
+        Answer(Sub() message = CloseMessageBox(),
+               Sub()
+                   Dim dvd As dlgDVD = Global.SubAdd_2007.My.MyProject.Forms.dlgDVD
+                   listed = dvd.ListView1.Items.Count
+                   dvd.Cancel_Button.PerformClick()
+               End Sub)
         Raise(form, "cmdDisc_MouseUp")
-        Assert.False(String.IsNullOrEmpty(message))
+        Assert.Null(message)
+        Assert.Equal(0, listed)
+        Assert.True(Global.SubAdd_2007.My.MyProject.Forms.m_dlgLoading.IsDisposed)
     End Sub
 
     'J4

@@ -47,6 +47,29 @@ Public Class SubtitleTests
         Assert.EndsWith("movie.srt", form.txtFile2.Text)
     End Sub
 
+    'A timing line too short to cut leaves its end empty, a cue followed at once by the next number
+    'keeps its text, and a file that can't be opened ends the load with its error.
+    <Fact>
+    Public Sub LoadKeepsTheListsInStepAndReportsAFileItCannotOpen()
+        LoadSubtitles("1|00:00:01 --> 00:00:03|Short timing||2|00:00:04,000 --> 00:00:06,000|No blank line after|3|00:00:07,000 --> 00:00:08,000|Third|")
+        Dim help As dlgSubHelp = forms.dlgSubHelp
+        Assert.Equal({"00:00:01", "00:00:04", "00:00:07"}, Items(help.lstStart))
+        Assert.Equal({"", "00:00:06", "00:00:08"}, Items(help.lstEnd))
+        Assert.Equal({"Short timing", "No blank line after", "Third"}, Items(help.lstText))
+
+        ' The file goes once the dialog has accepted it.
+        Dim file As String = Path.Combine(NewFolder(), "gone.srt")
+        IO.File.WriteAllText(file, "1")
+        AddHandler form.Open1.FileOk, Sub() IO.File.Delete(file)
+        Dim message As String = Nothing
+        Answer(Sub() ChooseFile(form.Open1, file), Sub() message = CloseMessageBox())
+        Using watchdog As New Threading.Timer(Sub() Environment.FailFast("Loading a file that can't be opened hangs"), Nothing, 30000, Threading.Timeout.Infinite)
+            Raise(form, "cmdOpen2_MouseUp")
+        End Using
+        Assert.Contains("gone.srt", message)
+        Assert.True(forms.m_dlgLoading.IsDisposed)
+    End Sub
+
     'J12: each cue takes its own look, whatever the cue before it had.
     <Fact>
     Public Sub CuesShowFromTheirStartAndHideAtTheirEnd()
@@ -111,18 +134,23 @@ Public Class SubtitleTests
                Sub() messages.Add(CloseMessageBox()),
                Sub()
                    color.txtGreen.Text = "128"
-                   color.txtBlue.Text = "0"
-                   color.OK_Button.PerformClick()
+                   color.txtBlue.Text = ""
                End Sub,
+               Sub() messages.Add(CloseMessageBox()),
+               Sub() color.OK_Button.PerformClick(),
                Sub() edit.OK_Button.PerformClick())
         Raise(form, "cmdEdit_MouseUp")
 
-        Assert.Equal({"Invalid Value", "The value must be number"}, messages)
+        Assert.Equal({"Invalid Value", "The value must be number", "The value must be number"}, messages)
         Assert.Equal(255, color.trkRed.Value)
         Assert.Equal(font, form.Sub1.Font.Name)
         Assert.Equal(18.0F, form.Sub1.Font.Size)
         Assert.True(form.Sub1.Font.Bold)
         Assert.Equal(Drawing.Color.FromArgb(255, 128, 0).ToArgb(), form.Sub1.ForeColor.ToArgb())
+        ' A slider still moves the swatch while a box is empty.
+        color.trkRed.Value = 64
+        Raise(color, "trkRed_Scroll", EventArgs.Empty)
+        Assert.Equal(Drawing.Color.FromArgb(64, 128, 0).ToArgb(), color.picColor.BackColor.ToArgb())
 
         form.Close()
         Dim settings = Global.SubAdd_2007.My.MySettings.Default
