@@ -25,7 +25,13 @@ Public Class frmDownloadUpdate
         Dim TempFile As String = My.Computer.FileSystem.SpecialDirectories.Desktop & "\SubAdd_Update.rar"
         Dim Started_at As DateTime = DateTime.Now
         Dim webclient1 As New WebClient
-        Dim Stream_Content As Stream = webclient1.OpenRead(URL)
+        Dim Stream_Content As Stream = Nothing
+        Try
+            Stream_Content = webclient1.OpenRead(URL)
+        Catch ex As WebException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         Dim localStream As New FileStream(TempFile, FileMode.Create)
         Dim headList As WebHeaderCollection = webclient1.ResponseHeaders
         Dim byteread As Integer

@@ -225,6 +225,13 @@ Public Class OnlineTests
         End Try
         Assert.Null(message)
         Assert.Equal(update, IO.File.ReadAllBytes(desktop))
+
+        ' An update the server can't give is reported.
+        window = forms.frmDownloadUpdate
+        window.Button1.Tag = "http://subadd-updates.example/updates/Missing.rar"
+        Answer(Sub() message = CloseMessageBox())
+        window.webclientprogress()
+        Assert.Contains("404", message)
     End Sub
 
     'J19
