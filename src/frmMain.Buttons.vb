@@ -530,7 +530,6 @@ nextline:
     Private Sub cmdDelete2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmdDelete2.MouseUp
 
         cmdDelete2.Image = My.Resources.imgDeleteSel
-        cmdDelete2.Image = My.Resources.imgDeleteSel
         txtFile2.Text = ""
 
         dlgSubHelp.lstStart.Items.Clear()

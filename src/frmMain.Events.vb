@@ -201,7 +201,7 @@ Partial Public Class frmMain
             ElseIf WMP1.Ctlcontrols.currentPositionString.Length = 8 Then
                 x = WMP1.Ctlcontrols.currentPositionString
             End If
-            If dlgSubHelp.lstStart.FindString(x) <> "-1" Then
+            If dlgSubHelp.lstStart.FindString(x) <> -1 Then
                 dlgSubHelp.lstStart.SelectedIndex = dlgSubHelp.lstStart.FindString(x)
                 dlgSubHelp.lstEnd.SelectedIndex = dlgSubHelp.lstStart.FindString(x)
                 dlgSubHelp.lstText.SelectedIndex = dlgSubHelp.lstStart.FindString(x)
@@ -241,8 +241,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub WMP1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WMP1.SizeChanged
-        Dim yy, x
-        yy = Sub1.Top + Sub1.Height
+        Dim x
         x = pY - WMP1.Height
         Sub1.Top = Sub1.Top - x
         pY = WMP1.Height

@@ -371,11 +371,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SubSearch()
-        Dim intTitle As String
+        Dim strTitle As String
         ' The site is picked by the combo text, so each branch string must equal an item added in
         ' a hover handler. Text that matches no branch opens nothing.
         ' Escaped, so spaces and "&" or "#" in a title stay inside the address.
-        intTitle = Uri.EscapeDataString(txtTitle1.Text)
+        strTitle = Uri.EscapeDataString(txtTitle1.Text)
 
         'When Title is empty..
         If txtTitle1.Text = "" And txtTitle1.Enabled Then
@@ -384,40 +384,40 @@ Partial Public Class frmMain
             'When Title is not empty and Language is Dutch..
         ElseIf cmbSite.Text = "Ondertitels" Then
             ' Process.Start with a web address opens it in the default browser.
-            Process.Start("http://www.ondertitel.com/?p=zoek&type=&trefwoord=" + intTitle + "&p=zoek")
+            Process.Start("http://www.ondertitel.com/?p=zoek&type=&trefwoord=" + strTitle + "&p=zoek")
 
         ElseIf cmbSite.Text = "NL Ondertitels" Then
-            Process.Start("http://www.nlondertitels.com/search/q/" + intTitle + "/1")
+            Process.Start("http://www.nlondertitels.com/search/q/" + strTitle + "/1")
 
             'When Title is not empty and Language is German..
         ElseIf cmbSite.Text = "Subtitles.de" Then
-            Process.Start("http://www.subtitles.de/main.php?l=deutsch&such_str=" + intTitle)
+            Process.Start("http://www.subtitles.de/main.php?l=deutsch&such_str=" + strTitle)
 
             'When Title is not empty and Language is Greek..
         ElseIf cmbSite.Text = "GreekTVsubS" Then
-            Process.Start("http://www.greektvsubs.gr/search.php?do=process&showposts=0&quicksearch=1&s=SESSION_HASH_PLACEHOLDER&query=" + intTitle)
+            Process.Start("http://www.greektvsubs.gr/search.php?do=process&showposts=0&quicksearch=1&s=SESSION_HASH_PLACEHOLDER&query=" + strTitle)
 
         ElseIf cmbSite.Text = "Dvd Stuff" Then
-            Process.Start("http://dvd.stuff.gr/subtitles/index.php?act=searchab&abb=" + intTitle)
+            Process.Start("http://dvd.stuff.gr/subtitles/index.php?act=searchab&abb=" + strTitle)
 
         ElseIf cmbSite.Text = "Greek Subs" Then
-            Process.Start("http://www.greeksubs.com/subtitles.php?initial=" + intTitle)
+            Process.Start("http://www.greeksubs.com/subtitles.php?initial=" + strTitle)
 
             'When Title is not empty and Language is Multi..
         ElseIf cmbSite.Text = "Subtitles.images.o2.cz" Then
-            Process.Start("http://www.google.com/custom?domains=subtitles.images.o2.cz&q=" + intTitle + "&sa=Search&sitesearch=subtitles.images.o2.cz&client=pub-PUBLISHER_ID_PLACEHOLDER&forid=1&ie=UTF-8&oe=UTF-8&cof=GALT%3A%23FFFFFF%3BGL%3A1%3BDIV%3A%23336666%3BVLC%3AFFFFFF%3BAH%3Acenter%3BBGC%3A003333%3BLBGC%3A000000%3BALC%3A66CCCC%3BLC%3A66CCCC%3BT%3A90DCEC%3BGFNT%3A66CCCC%3BGIMP%3A66CCCC%3BLH%3A50%3BLW%3A380%3BL%3Ahttp%3A%2F%2Fnews.o2.cz%2Fsubtitles%2Fsubtitles.gif%3BS%3Ahttp%3A%2F%2Fsubtitles.images.o2.cz%3BFORID%3A1%3B&hl=en")
+            Process.Start("http://www.google.com/custom?domains=subtitles.images.o2.cz&q=" + strTitle + "&sa=Search&sitesearch=subtitles.images.o2.cz&client=pub-PUBLISHER_ID_PLACEHOLDER&forid=1&ie=UTF-8&oe=UTF-8&cof=GALT%3A%23FFFFFF%3BGL%3A1%3BDIV%3A%23336666%3BVLC%3AFFFFFF%3BAH%3Acenter%3BBGC%3A003333%3BLBGC%3A000000%3BALC%3A66CCCC%3BLC%3A66CCCC%3BT%3A90DCEC%3BGFNT%3A66CCCC%3BGIMP%3A66CCCC%3BLH%3A50%3BLW%3A380%3BL%3Ahttp%3A%2F%2Fnews.o2.cz%2Fsubtitles%2Fsubtitles.gif%3BS%3Ahttp%3A%2F%2Fsubtitles.images.o2.cz%3BFORID%3A1%3B&hl=en")
 
         ElseIf cmbSite.Text = "Subscene" Then
-            Process.Start("http://subscene.com/subtitlesearch.aspx?title=" + intTitle)
+            Process.Start("http://subscene.com/subtitlesearch.aspx?title=" + strTitle)
 
         ElseIf cmbSite.Text = "DivX Subtitles" Then
-            Process.Start("http://www.divxsubtitles.net/page_searchedsubtitles.php?_language=-1&_format=-1&_date=-1&nbcd=-1&_grade=-2&_character=-1&_free=" + intTitle + "&firstSearch=true&pageNo=1&recPerPage=40")
+            Process.Start("http://www.divxsubtitles.net/page_searchedsubtitles.php?_language=-1&_format=-1&_date=-1&nbcd=-1&_grade=-2&_character=-1&_free=" + strTitle + "&firstSearch=true&pageNo=1&recPerPage=40")
 
         ElseIf cmbSite.Text = "RDW Subtitles" Then
-            Process.Start("http://subtitles.xvidstation.com/index.php?page=3&action=search&search_keywords=" + intTitle)
+            Process.Start("http://subtitles.xvidstation.com/index.php?page=3&action=search&search_keywords=" + strTitle)
 
         ElseIf cmbSite.Text = "Subbiee Search" Then
-            Process.Start("http://www.subbiee.com/index.php?title=" + intTitle + "&lang=0&search=+Search+")
+            Process.Start("http://www.subbiee.com/index.php?title=" + strTitle + "&lang=0&search=+Search+")
 
         ElseIf cmbSite.Text = "Any Subs" Then
             ' Only the home page opens here; the title is not passed on.
@@ -425,21 +425,21 @@ Partial Public Class frmMain
 
             'When Title is not empty and Language is Polish..
         ElseIf cmbSite.Text = "KinoMania" Then
-            Process.Start("http://www.kinomania.org/index.php?mode=szukaj&sercz=" + intTitle + "&sercz_mode=napis&Submit.x=0&Submit.y=0")
+            Process.Start("http://www.kinomania.org/index.php?mode=szukaj&sercz=" + strTitle + "&sercz_mode=napis&Submit.x=0&Submit.y=0")
 
         ElseIf cmbSite.Text = "Napisy.org" Then
-            Process.Start("http://napisy.org/Szukaj/" + intTitle + "/")
+            Process.Start("http://napisy.org/Szukaj/" + strTitle + "/")
 
         ElseIf cmbSite.Text = "Napisy.info" Then
-            Process.Start("http://napisy.info/SzukajTytulow.php?t=" + intTitle)
+            Process.Start("http://napisy.info/SzukajTytulow.php?t=" + strTitle)
 
             'When Title is not empty and Language is Portuguese..
         ElseIf cmbSite.Text = "Central Subtitles" Then
-            Process.Start("http://www.central-subtitles.com/legendas/?c=search&string=" + intTitle + "&Submit2322=Go%21")
+            Process.Start("http://www.central-subtitles.com/legendas/?c=search&string=" + strTitle + "&Submit2322=Go%21")
 
             'When Title is not empty and Language is Spanish..
         ElseIf cmbSite.Text = "SubDivX" Then
-            Process.Start("http://www.subdivx.com/index.php?accion=5&realiza_b=1&buscar=" + intTitle + "&submit=buscar+subt%EDtulo")
+            Process.Start("http://www.subdivx.com/index.php?accion=5&realiza_b=1&buscar=" + strTitle + "&submit=buscar+subt%EDtulo")
 
             'When Title is not empty and Language is Swedish..
         ElseIf cmbSite.Text = "DivX Sweden" Then
