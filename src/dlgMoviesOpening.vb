@@ -86,25 +86,23 @@ Public Class dlgMoviesOpening
         System.Diagnostics.Process.Start("http://www.google.com/search?q=" & Uri.EscapeDataString(ListBox1.Text))
     End Sub
 
-    Private Sub NewMovies(ByVal iurl As Object)
+    Private Sub NewMovies(ByVal url As String)
         On Error GoTo er
 
         lblWait.Text = ".:: Please Wait ::."
         Application.DoEvents()
 
-        Dim webAddress As String = CStr(iurl)
-
         Dim wc As New System.Net.WebClient
-        Dim strm As System.IO.Stream = wc.OpenRead(webAddress)
+        Dim strm As System.IO.Stream = wc.OpenRead(url)
         Dim sr As New System.IO.StreamReader(strm)
-        Dim datr As String = ""
+        Dim pageLine As String = ""
 
         While sr.EndOfStream = False
-            datr = sr.ReadLine()
+            pageLine = sr.ReadLine()
 
             ' ReadLine drops line breaks, so lines are joined with nothing between them; match
             ' positions refer to this joined text.
-            RichTextBox1.Text &= datr
+            RichTextBox1.Text &= pageLine
             Application.DoEvents()
         End While
         ' Frees the connection: only two to one server may be open at once.
@@ -121,7 +119,7 @@ er:
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgMoviesOpening_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shown before the blocking download so the wait label is visible meanwhile.
         Me.Show()
         NewMovies("http://www.hollywoodjesus.com/moviesOpening.cfm")

@@ -80,26 +80,25 @@ Public Class dlgMoviesSoon
         Process.Start("http://www.google.com/search?q=" & Uri.EscapeDataString(ListBox1.Text))
     End Sub
 
-    Private Sub NewMovies(ByVal iurl As Object)
+    Private Sub NewMovies(ByVal url As String)
         ' Any failure ends the download and shows its error in the label.
         On Error GoTo er
         lblWait.Text = ".:: Please Wait ::."
         Application.DoEvents()
-        Dim url As String = iurl
         Dim client As New System.Net.WebClient
 
-        Dim retVal As System.IO.Stream
-        retVal = client.OpenRead(url)
-        Dim RetVal2 As New System.IO.StreamReader(retVal)
-        Dim tstring As String = ""
-        Do Until RetVal2.EndOfStream
-            tstring = RetVal2.ReadLine
+        Dim strm As System.IO.Stream
+        strm = client.OpenRead(url)
+        Dim sr As New System.IO.StreamReader(strm)
+        Dim pageLine As String = ""
+        Do Until sr.EndOfStream
+            pageLine = sr.ReadLine
             ' ReadLine drops line breaks, so the page becomes one unbroken string.
-            RichTextBox1.Text = RichTextBox1.Text & tstring
+            RichTextBox1.Text = RichTextBox1.Text & pageLine
             Application.DoEvents()
         Loop
         ' Frees the connection: only two to one server may be open at once.
-        RetVal2.Close()
+        sr.Close()
         Application.DoEvents()
         ' Matches the literal text font_red_title"> so each title starts right after it.
         TestExpression("font_red_title"">")
@@ -109,7 +108,7 @@ er:
         lblWait.Text = Err.Description
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dlgMoviesSoon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Showing first lets the form and wait label appear before the download runs.
         Me.Show()
         NewMovies("http://www.hollywoodjesus.com/moviesComingSoon.cfm")
